@@ -1,0 +1,3 @@
+Public Class Notify_box
+
+End Class
