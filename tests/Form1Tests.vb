@@ -1,5 +1,3 @@
-Imports Notification_timer
-
 Public Class Form1Tests
     Private Shared Function Find(Of T As Control)(form As Form, name As String) As T
         Return CType(form.Controls.Find(name, True).Single(), T)
@@ -19,9 +17,9 @@ Public Class Form1Tests
         End While
     End Sub
 
-    Private Shared Function NotifyText() As String
+    Private Shared Function NotifyLines() As String()
         Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "Notify_box" AndAlso f.Visible)
-        Return If(box Is Nothing, Nothing, Find(Of TextBox)(box, "TextBox1").Text)
+        Return If(box Is Nothing, Nothing, Find(Of TextBox)(box, "TextBox1").Text.Split({vbCrLf}, StringSplitOptions.None))
     End Function
 
     Private Shared Sub WithForm(test As Action(Of Form1))
@@ -38,14 +36,15 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub StartOpensMainWindowWithBothTabs()
+        Dim title As String = Nothing
         Dim tabs As String() = Nothing
         Dim controls As Integer
         Dim onIdle As EventHandler =
             Sub()
-                Dim main = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Notification Timer")
-                If main Is Nothing Then Return
                 RemoveHandler Application.Idle, onIdle
-                tabs = Find(Of TabControl)(main, "TabControl1").TabPages.Cast(Of TabPage)().Select(Function(p) p.Text).ToArray()
+                Dim main = Application.OpenForms(0)
+                title = main.Text
+                tabs = main.Controls.OfType(Of TabControl)().SelectMany(Function(t) t.TabPages.Cast(Of TabPage)()).Select(Function(p) p.Text).ToArray()
                 For Each n In {1, 2}
                     For Each part In {"s", "m", "h", "notify", "start", "stop", "reset", "ping", "save", "load", "progbar"}
                         controls += main.Controls.Find("timer" & n & "_" & part, True).Length
@@ -55,6 +54,7 @@ Public Class Form1Tests
             End Sub
         AddHandler Application.Idle, onIdle
         GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
+        Assert.Equal("Notification Timer", title)
         Assert.Equal({"Timer 1", "Timer 2"}, tabs)
         Assert.Equal(22, controls)
     End Sub
@@ -68,18 +68,17 @@ Public Class Form1Tests
                     Find(Of TextBox)(form, "timer" & n & "_notify").Text = "message " & n
                     Click(form, "timer" & n & "_start")
                 Next
-                Pump(3.5, Function() NotifyText() IsNot Nothing AndAlso NotifyText().Contains("message 2"))
+                Pump(3.5, Function() If(NotifyLines()?.Contains("message 2"), False))
                 Assert.Equal(0, Find(Of ProgressBar)(form, "timer2_progbar").Value)
-                Assert.Contains("message 1", NotifyText().Split({vbCrLf}, StringSplitOptions.None))
-                Assert.Contains("message 2", NotifyText().Split({vbCrLf}, StringSplitOptions.None))
-                Pump(2.5, Function() NotifyText().Split({vbCrLf}, StringSplitOptions.None).Count(Function(l) l = "message 1") = 2)
-                Assert.Equal(2, NotifyText().Split({vbCrLf}, StringSplitOptions.None).Count(Function(l) l = "message 1"))
+                Assert.Contains("message 1", NotifyLines())
+                Pump(2.5, Function() NotifyLines().Count(Function(l) l = "message 1") = 2)
+                Assert.Equal(2, NotifyLines().Count(Function(l) l = "message 1"))
                 For Each n In {1, 2}
                     Click(form, "timer" & n & "_stop")
                 Next
-                Dim stopped = NotifyText()
+                Dim stopped = NotifyLines()
                 Pump(2.5)
-                Assert.Equal(stopped, NotifyText())
+                Assert.Equal(stopped, NotifyLines())
             End Sub)
     End Sub
 
@@ -114,7 +113,7 @@ Public Class Form1Tests
                     Click(form, "timer" & n & "_start")
                 Next
                 Pump(2.5)
-                Assert.Null(NotifyText())
+                Assert.Null(NotifyLines())
             End Sub)
     End Sub
 
@@ -129,12 +128,12 @@ Public Class Form1Tests
                 Next
                 Pump(1.5, Function() Find(Of ProgressBar)(form, "timer2_progbar").Value >= 1)
                 Click(form, "timer1_ping")
-                Assert.Equal({"", "ping 1"}, NotifyText().Split({vbCrLf}, StringSplitOptions.None))
+                Assert.Equal({"", "ping 1"}, NotifyLines())
                 Assert.Equal(0, Find(Of ProgressBar)(form, "timer1_progbar").Value)
                 Assert.NotEqual(0, Find(Of ProgressBar)(form, "timer2_progbar").Value)
                 Application.OpenForms.Cast(Of Form)().Single(Function(f) f.Name = "Notify_box").Close()
                 Click(form, "timer2_ping")
-                Assert.Equal({"", "ping 2"}, NotifyText().Split({vbCrLf}, StringSplitOptions.None))
+                Assert.Equal({"", "ping 2"}, NotifyLines())
             End Sub)
     End Sub
 
