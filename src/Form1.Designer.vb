@@ -53,7 +53,7 @@ Partial Class Form1
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.timer2_s = New System.Windows.Forms.NumericUpDown()
-        Me.Ticker = New System.Windows.Forms.Timer(Me.components)
+        Me.ticker1 = New System.Windows.Forms.Timer(Me.components)
         Me.ticker2 = New System.Windows.Forms.Timer(Me.components)
         Me.TabControl1.SuspendLayout()
         Me.TabPage1.SuspendLayout()
@@ -338,9 +338,9 @@ Partial Class Form1
         Me.timer2_s.Size = New System.Drawing.Size(83, 20)
         Me.timer2_s.TabIndex = 11
         '
-        'Ticker
+        'ticker1
         '
-        Me.Ticker.Interval = 1000
+        Me.ticker1.Interval = 1000
         '
         'ticker2
         '
@@ -394,7 +394,7 @@ Partial Class Form1
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents timer2_s As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Ticker As System.Windows.Forms.Timer
+    Friend WithEvents ticker1 As System.Windows.Forms.Timer
     Friend WithEvents timer1_load As System.Windows.Forms.Button
     Friend WithEvents timer1_save As System.Windows.Forms.Button
     Friend WithEvents timer2_load As System.Windows.Forms.Button

@@ -20,7 +20,7 @@ Public Class Form1
         start_timer1()
     End Sub
     Private Sub start_timer1()
-        Ticker.Start()
+        ticker1.Start()
         ' Ticks are 1000 ms, so Maximum is in seconds: 1 h 2 m 5 s gives 3725. Start does not zero
         ' Value. If Value already exceeds the new Maximum, the bar clamps it and the next tick
         ' notifies.
@@ -28,7 +28,7 @@ Public Class Form1
     End Sub
 
     Private Sub timer1_stop_Click(sender As Object, e As EventArgs) Handles timer1_stop.Click
-        Ticker.Stop()
+        ticker1.Stop()
     End Sub
 
     Private Sub timer1_reset_Click(sender As Object, e As EventArgs) Handles timer1_reset.Click
@@ -87,7 +87,7 @@ Public Class Form1
         timer2_progbar.Value = 0
     End Sub
 
-    Private Sub ticker_Tick(sender As Object, e As EventArgs) Handles Ticker.Tick
+    Private Sub ticker1_Tick(sender As Object, e As EventArgs) Handles ticker1.Tick
         ' A zero interval leaves the ticker running but never notifies.
         If timer1_progbar.Maximum <> 0 Then
             ' Value only equals Maximum after Maximum increments, so the message fires on the tick
